@@ -1,5 +1,5 @@
-' The form's jobs, each through a shown Form1 with its real controls, one at a time:
-' Windows Forms under Mono wants them on one thread.
+' The form's jobs, each through a shown Form1 with its real controls.
+' Windows Forms under Mono takes them one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class Form1Tests

@@ -6,7 +6,7 @@ Public Class NotesSession
 
     Private UserName As String
 
-    Public Sub Initialize(Optional ByVal Password As String = "")
+    Public Sub Initialize(ByVal Password As String)
         ' Notes reads the identity from the user's ID file; here it is the user running the program.
         UserName = Environment.UserName
     End Sub
@@ -17,7 +17,7 @@ Public Class NotesSession
         End Get
     End Property
 
-    Public Function GetDatabase(ByVal Server As String, ByVal DbFile As String, Optional ByVal CreateOnFail As Boolean = True) As NotesDatabase
+    Public Function GetDatabase(ByVal Server As String, ByVal DbFile As String, ByVal CreateOnFail As Boolean) As NotesDatabase
         If Server <> "" Then Throw New NotSupportedException("No Domino server here: " & Server)
         If CreateOnFail AndAlso Not IO.File.Exists(DbFile) Then IO.File.WriteAllText(DbFile, "")
         Return New NotesDatabase(IO.Path.GetFullPath(DbFile))

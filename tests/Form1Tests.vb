@@ -1,6 +1,4 @@
 ' The form's jobs, each through a shown Form1 with its real controls.
-' Windows Forms under Mono takes them one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class Form1Tests
 

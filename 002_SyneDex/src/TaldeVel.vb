@@ -7,8 +7,7 @@ Public Class TaldeVel
     Public Function Ping(ByVal Host As String) As Boolean
         If Host = "" Then Return False
         Try
-            Dim Result As Boolean = My.Computer.Network.Ping(Host)
-            Return Result
+            Return My.Computer.Network.Ping(Host)
         Catch e As Exception
             Return False
         End Try
